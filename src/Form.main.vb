@@ -9,6 +9,16 @@ Partial Public Class Main
 
     '****************************************************************************************************************************************
     '********* gestion de la traduction
+    ''' <summary>
+    ''' Shows the menu texts in the language stored in config/langue, which the first-run dialog
+    ''' sets. The language resource holds them for fr-FR, the one language offered.
+    ''' </summary>
+    Private Sub chargerLangue()
+        FrenchCulture = New System.Globalization.CultureInfo(ficIni.ReadString("config", "langue", "fr-FR"))
+        Thread.CurrentThread.CurrentUICulture = FrenchCulture
+        RM = New System.Resources.ResourceManager("StopClope.langue", GetType(Main).Assembly)
+        afficherTexte()
+    End Sub
 
     '****************************************************************************************************************************************
     '********* mise de la fenetre dans le tray
@@ -156,6 +166,7 @@ Partial Public Class Main
             ' If the form starts minimized, this sends it to the tray straight away.
             frmExample_Resize(sender, e)
         End If
+        chargerLangue()
         LB_raisons.Items.Clear()
         ' List.dat stores one reason per segment, separated by a single Chr(13). This is the
         ' format Main_Closing writes, so a LF would stay inside the text.
@@ -183,8 +194,9 @@ Partial Public Class Main
 
             Next
 
-            ' The last reason has no trailing separator, so it is added after the loop.
-            LB_raisons.Items.Add(str)
+            ' The last reason has no trailing separator, so it is added after the loop. An empty
+            ' file holds no reason at all.
+            If contents.Length > 0 Then LB_raisons.Items.Add(str)
         End If
 
         ' Checking here updates the milestone pictures and colours on startup, before any tick.
@@ -248,15 +260,15 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub TP_objEtapes_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TP_objEtapes_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TP_objEtapes.Enter
         testObjEtapes()
     End Sub
 
-    Private Sub TP_objEconomies_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TP_objEconomies_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TP_objEconomies.Enter
         testObjEconomies()
     End Sub
 
-    Private Sub TP_objDureeVie_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TP_objDureeVie_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TP_objDureeVie.Enter
         testObjDureeVie()
     End Sub
     ''' <summary>

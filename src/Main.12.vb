@@ -338,7 +338,7 @@ Partial Public Class Main
 					ficIni.Write("objectifs", "nb_d", ficIni.ReadInteger("objectifs", "nb_d", 0) + 1)
 				End If
 			End If
-			If dureeEpargnee >= 356.5 Then
+			If dureeEpargnee >= 365.5 Then
 				PB_duree_17.ImageIndex = 5
 				L_duree_17.ForeColor = Color.Green
 				If ficIni.ReadInteger("objectifs", "d_17", 0) = 0 Then
