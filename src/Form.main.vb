@@ -88,6 +88,9 @@ Partial Public Class Main
         Dim cigParJour, contenu As Integer
         Dim dateArret As DateTime
         Dim devise As String = ficIni.ReadString("config", "devise", "€")
+        ' A tick inside an open alert's modal loop waits for the next one: the alert's goal flag
+        ' is written only once it closes.
+        If F_alerte.Visible Then Exit Sub
         ' The milestone checks run first and may show modal alerts before the labels are
         ' refreshed.
         testObjEtapes()

@@ -13,7 +13,8 @@ Namespace NETXP.Controls.Docking
 
     ''' <summary>
     ''' Shows one page at a time, with a strip of buttons, one per page Title, to choose it.
-    ''' Selecting a page, from code or from the strip, raises that page's Enter event.
+    ''' Selecting a page, from code or from the strip, raises that page's Enter event once the form
+    ''' has been shown: on Windows, Enter follows the focus, which a loading form doesn't have.
     ''' </summary>
     Public Class TabControl
         Inherits Panel
@@ -23,6 +24,8 @@ Namespace NETXP.Controls.Docking
         Private _selectedTab As TabPage
         Private _hideTabsMode As HideTabsModes
         Private _positionTop As Boolean = True
+        Private form As Form
+        Private formShown As Boolean
 
         Public ReadOnly Property TabPages As New TabPageCollection(Me)
         Public Property BoldSelectedPage As Boolean
@@ -63,9 +66,25 @@ Namespace NETXP.Controls.Docking
             Set(ByVal value As TabPage)
                 If value Is _selectedTab Then Return
                 ShowPage(value)
-                value.RaiseEnter()
+                WatchForm()
+                If formShown Then value.RaiseEnter()
             End Set
         End Property
+
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            WatchForm()
+        End Sub
+
+        ''' <summary>
+        ''' Under Mono, a form's Visible and Created are already True inside its Load handler, so
+        ''' only its Shown event tells that it is no longer loading.
+        ''' </summary>
+        Private Sub WatchForm()
+            If form IsNot Nothing Then Return
+            form = FindForm()
+            If form IsNot Nothing Then AddHandler form.Shown, Sub() formShown = True
+        End Sub
 
         ''' <summary>
         ''' The first page added is shown without an Enter event: nothing has selected it yet.

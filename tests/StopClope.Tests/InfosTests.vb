@@ -8,8 +8,10 @@ Public Class InfosTests
     Public Sub MesInformations_ChargeLesReglagesEnregistres()
         Preparer(Reglages(Arret, "cigParJour=15", "contenu=25", "prix=6.5", "devise=CHF"))
         Session(Sub(f)
+                    ' Stored after start: the page reads the settings when it is chosen.
+                    Ini().Write("config", "prenom", "Marie")
                     Declencher(f.L_infos, "OnClick")
-                    Assert.Equal("Paul", f.TB_prenom.Text)
+                    Assert.Equal("Marie", f.TB_prenom.Text)
                     Assert.Equal(Arret.Date, f.DTP_date.Value.Date)
                     Assert.Equal(Arret.TimeOfDay, f.DTP_heure.Value.TimeOfDay)
                     Assert.Equal(15D, f.NUD_nbCigParJour.Value)

@@ -11,6 +11,8 @@ Public Class ObjectifsTests
         Preparer(lignes.ToArray())
         Session(Sub(f)
                     Assert.Equal(New String() {"1 heure sans fumer !", "8 heures sans fumer !", "24 heures sans fumer !", "2 jours sans fumer !"}, Alertes)
+                    ' Alerts raised while the form loads carry the first name too.
+                    Assert.Equal(New String() {"Bravo Paul !"}, Titres.Distinct())
                     Assert.Equal(Color.Green, f.L_etape_4.ForeColor)
                     Assert.Equal(1, f.PB_etapes_4.ImageIndex)
                     Assert.NotEqual(Color.Green, f.L_etape_5.ForeColor)
@@ -27,6 +29,28 @@ Public Class ObjectifsTests
                     Assert.Empty(Alertes)
                     Assert.Equal(1, f.PB_etapes_4.ImageIndex)
                     Assert.Equal("4/12", f.L_nbEtapes.Text)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnTopPendantUneAlerte_NeLaRouvrePas_EtLObjectifCompteUneFois()
+        Preparer(Reglages(Date.Now.AddDays(1)))
+        Session(Sub(f)
+                    Ini().Write("config", "dateArret", Horodatage(Date.Now.AddHours(-2)))
+                    Dim erreur As Exception = Nothing
+                    PendantAlerte = Sub()
+                                        PendantAlerte = Nothing
+                                        Try
+                                            Declencher(f.Timer, "OnTick")
+                                        Catch ex As Exception
+                                            erreur = ex
+                                        End Try
+                                    End Sub
+                    Declencher(f.Timer, "OnTick")
+                    Assert.Null(erreur)
+                    Assert.Equal(New String() {"1 heure sans fumer !"}, Alertes)
+                    Assert.Equal("1", LireIni("objectifs", "et_1"))
+                    Assert.Equal("1", LireIni("objectifs", "nb_et"))
                 End Sub)
     End Sub
 

@@ -6,12 +6,15 @@ Imports System.Threading
 ''' <summary>
 ''' Drives the program's own forms as a user would: each test runs on an STA thread, in the
 ''' folder of this exe (the program's Application.StartupPath), and a timer answers the modal
-''' dialogs that the program opens: OK on F_langue, Fermer on F_alerte (keeping its message).
+''' dialogs that the program opens: OK on F_langue, Fermer on F_alerte (keeping its title and
+''' message, after running PendantAlerte if a test set it).
 ''' </summary>
 Friend Module Ui
 
     Public ReadOnly Dossier As String = Application.StartupPath
     Public ReadOnly Alertes As New List(Of String)
+    Public ReadOnly Titres As New List(Of String)
+    Public PendantAlerte As Action
     Public LangueFermee As Boolean
 
     ''' <summary>
@@ -69,6 +72,8 @@ Friend Module Ui
                                   End Try
                               End Sub)
         Alertes.Clear()
+        Titres.Clear()
+        PendantAlerte = Nothing
         LangueFermee = False
         fil.SetApartmentState(ApartmentState.STA)
         fil.Start()
@@ -83,6 +88,8 @@ Friend Module Ui
                 LangueFermee = True
                 DirectCast(f, F_langue).B_OK.PerformClick()
             ElseIf TypeOf f Is F_alerte Then
+                If PendantAlerte IsNot Nothing Then PendantAlerte()
+                Titres.Add(f.Text)
                 Alertes.Add(DirectCast(f, F_alerte).L_msg.Text)
                 DirectCast(f, F_alerte).B_fermer.PerformClick()
             End If
