@@ -890,7 +890,7 @@ Partial Public Class Main
         Me.L_decision.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.L_decision.Location = New System.Drawing.Point(0, 32)
         Me.L_decision.Name = "L_decision"
-        Me.L_decision.Size = New System.Drawing.Size(336, 16)
+        Me.L_decision.Size = New System.Drawing.Size(336, 24)
         Me.L_decision.TabIndex = 5
         Me.L_decision.Text = "J'ai arrêté de fumer le"
         Me.L_decision.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -24,7 +24,7 @@ Partial Public Class Main
         Me.L_dateArret.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.L_dateArret.Location = New System.Drawing.Point(0, 56)
         Me.L_dateArret.Name = "L_dateArret"
-        Me.L_dateArret.Size = New System.Drawing.Size(336, 16)
+        Me.L_dateArret.Size = New System.Drawing.Size(336, 24)
         Me.L_dateArret.TabIndex = 0
         Me.L_dateArret.Text = "XXXXX"
         Me.L_dateArret.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -1,8 +1,11 @@
 Public Class TrayTests
 
     ''' <summary>
-    ''' Under Mono, showing a minimized form raises Resize again, so the program's own handler
-    ''' hides the window once more after the double click: only what RestoreWindow sets is checked.
+    ''' The test minimizes through WindowState, not through the window manager. Mono then still
+    ''' reads Minimized while the double click shows the hidden form, raises Resize, and the
+    ''' program's own handler hides it once more; minimized from the title bar's button, the window
+    ''' comes back (seen under Xvfb with openbox and trayer). So only what RestoreWindow sets is
+    ''' checked.
     ''' </summary>
     <Fact>
     Public Sub Reduire_CacheLaFenetreDerriereLIconeDuCompteur_EtLeDoubleClicLaRestaure()
