@@ -241,8 +241,8 @@ Partial Public Class Main
 
     Private Sub L_aujourdhui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L_aujourdhui.Click
         ' "premier" 0 means setup is done, so the situation tab is shown. Otherwise the intro tab
-        ' is shown.
-        If ficIni.ReadInteger("config", "premier", 0) = 0 Then
+        ' is shown, as it is when the key is missing.
+        If ficIni.ReadInteger("config", "premier", 1) = 0 Then
             TC_main.SelectedTab = TP_situation
         Else
             TC_main.SelectedTab = TP_intro

@@ -21,6 +21,11 @@ Public Class MenuTests
                     Declencher(f.L_aPropos, "OnClick")
                     Declencher(f.L_aujourdhui, "OnClick")
                     Assert.Same(f.TP_intro, f.TC_main.SelectedTab)
+                    ' So does a settings file that holds no "premier" at all.
+                    File.WriteAllLines(Path.Combine(Dossier, "stopClope.ini"), {"[config]", "cigParJour=20", "contenu=20", "prix=5"})
+                    Declencher(f.L_aPropos, "OnClick")
+                    Declencher(f.L_aujourdhui, "OnClick")
+                    Assert.Same(f.TP_intro, f.TC_main.SelectedTab)
                     Declencher(f.RAC_mesInfos, "OnClick")
                     Assert.Same(f.TP_infos, f.TC_main.SelectedTab)
                 End Sub)
