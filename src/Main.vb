@@ -8,6 +8,12 @@ Imports NETXP.Controls
 Imports NETXP.Controls.TaskPane
 Imports NETXP.Controls.Docking
 Imports NETXP.Components
+Imports NETXP.Controls.Bars
+Imports NETXP.Graphics
+Imports Microsoft.VisualBasic
+Imports System.Security.Cryptography
+Imports System.Data.SqlClient
+Imports System.Drawing.Printing
 
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
