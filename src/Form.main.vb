@@ -32,7 +32,7 @@ Partial Public Class Main
         Me.WindowState = FormWindowState.Normal
         Me.Focus()
     End Sub
-    Private Sub frmExample_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub Main_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' Minimizing hides the form from the taskbar. The icon is made visible before the hide, so
         ' a double click on it is always left as the way back.
         If Me.WindowState = FormWindowState.Minimized Then
@@ -41,7 +41,7 @@ Partial Public Class Main
             Me.Hide()
         End If
     End Sub
-    Private Sub NotifyIcon1_DoubleClick( _
+    Private Sub NotifyIconEx1_DoubleClick( _
         ByVal sender As Object, _
         ByVal e As System.EventArgs) Handles NotifyIconEx1.DoubleClick
 
@@ -167,7 +167,7 @@ Partial Public Class Main
             ' This fills the situation labels at once instead of waiting for the first timer tick.
             TP_situation_Enter(sender, e)
             ' If the form starts minimized, this sends it to the tray straight away.
-            frmExample_Resize(sender, e)
+            Main_Resize(sender, e)
         End If
         chargerLangue()
         LB_raisons.Items.Clear()

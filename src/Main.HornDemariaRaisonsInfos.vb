@@ -7,7 +7,7 @@ Imports NETXP.Win32
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-#Region "Goulots"
+#Region "Résultat de Horn"
     ''' <summary>
     ''' Rebuilds the six bars from scratch each time the results page is entered. The reset must
     ''' come first, or every visit would add onto the previous totals. Each bar takes three
@@ -220,7 +220,7 @@ Partial Public Class Main
     End Sub
 #End Region
 
-#Region "Longues raisons"
+#Region "Raisons"
     ''' <summary>
     ''' All four buttons start disabled; typing text or selecting an item enables them again.
     ''' </summary>

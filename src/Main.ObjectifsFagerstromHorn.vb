@@ -1,7 +1,7 @@
 Partial Public Class Main
 	Inherits System.Windows.Forms.Form
 
-#Region " eventuels "
+#Region " objectifs "
 
 
 	''' <summary>
@@ -9,22 +9,22 @@ Partial Public Class Main
 	''' the alert for each milestone the first time it is reached.
 	''' </summary>
 	Public Function testObjEconomies()
-		Dim date_depart As Date = Convert.ToDateTime(ficIni.ReadString("config", "dateArret", Date.Now))
+		Dim dateArret As Date = Convert.ToDateTime(ficIni.ReadString("config", "dateArret", Date.Now))
 		Dim prix As Decimal = CDec(ficIni.ReadString("config", "prix", 0))
-		Dim nbCigSemaine As Decimal, cigParJour As Integer
+		Dim cigParHeure As Decimal, cigParJour As Integer
 		cigParJour = ficIni.ReadInteger("config", "cigParJour", 0)
 		' Cigarettes per day over 24 gives cigarettes per hour. Multiplied by the hours elapsed
 		' from the next line, this gives the cigarettes not smoked. Example: 20 a day over 48
 		' hours is 0.8333 × 48 = 40 cigarettes.
-		nbCigSemaine = cigParJour / 24
+		cigParHeure = cigParJour / 24
 		' Elapsed time is counted in hours, to match the per-hour rate above. If dateArret is
 		' missing, the default is now, so the elapsed time is zero.
-		Dim nbSemaines As Decimal = DateDiff(DateInterval.Hour, date_depart, Date.Now)
-		Dim paquetsAnnee As Integer = ficIni.ReadInteger("config", "contenu", 0)
+		Dim nbHeures As Decimal = DateDiff(DateInterval.Hour, dateArret, Date.Now)
+		Dim contenu As Integer = ficIni.ReadInteger("config", "contenu", 0)
 		' Cigarettes not smoked, divided by the pack size read from "contenu", times the pack
 		' price. Example: 40 cigarettes with packs of 20 at 10 each gives 20. This is Decimal
 		' division, so a "contenu" of 0 throws here, before any label is set.
-		Dim somme_economies As Decimal = (((nbSemaines * nbCigSemaine) / paquetsAnnee) * prix)
+		Dim somme_economies As Decimal = (((nbHeures * cigParHeure) / contenu) * prix)
 		Dim devise As String = ficIni.ReadString("config", "devise", "€")
 
 		' Labels and milestones stay untouched while "premier" is anything but 0. This includes
@@ -34,18 +34,18 @@ Partial Public Class Main
 			L_somme_1.Text = "Soit " + Math.Round(prix, 2).ToString + devise + " économisés"
 			' Each label shows the value of a fixed number of cigarettes: count / pack size × pack
 			' price. Example: 50 / 20 × 10 = 25. These use Double, unlike the Decimal total.
-			L_somme_2.Text = "Soit " + Math.Round(50 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " économisés"
-			L_somme_3.Text = "Soit " + Math.Round(100 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " économisés"
-			L_somme_4.Text = "Soit " + Math.Round(500 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " économisés"
-			L_somme_5.Text = "Soit " + Math.Round(1000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " économisés"
-			L_somme_6.Text = "Soit " + Math.Round(2000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " économisés"
-			L_somme_7.Text = "Soit " + Math.Round(3000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " économisés"
-			L_somme_8.Text = "Soit " + Math.Round(4000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " économisés"
-			L_somme_9.Text = "Soit " + Math.Round(5000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " économisés"
-			L_somme_10.Text = "Soit " + Math.Round(10000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " économisés"
+			L_somme_2.Text = "Soit " + Math.Round(50 / contenu * CDbl(prix), 2).ToString + devise + " économisés"
+			L_somme_3.Text = "Soit " + Math.Round(100 / contenu * CDbl(prix), 2).ToString + devise + " économisés"
+			L_somme_4.Text = "Soit " + Math.Round(500 / contenu * CDbl(prix), 2).ToString + devise + " économisés"
+			L_somme_5.Text = "Soit " + Math.Round(1000 / contenu * CDbl(prix), 2).ToString + devise + " économisés"
+			L_somme_6.Text = "Soit " + Math.Round(2000 / contenu * CDbl(prix), 2).ToString + devise + " économisés"
+			L_somme_7.Text = "Soit " + Math.Round(3000 / contenu * CDbl(prix), 2).ToString + devise + " économisés"
+			L_somme_8.Text = "Soit " + Math.Round(4000 / contenu * CDbl(prix), 2).ToString + devise + " économisés"
+			L_somme_9.Text = "Soit " + Math.Round(5000 / contenu * CDbl(prix), 2).ToString + devise + " économisés"
+			L_somme_10.Text = "Soit " + Math.Round(10000 / contenu * CDbl(prix), 2).ToString + devise + " économisés"
 
 			'--------> si valeur atteinte !!!
-			If ((nbSemaines * nbCigSemaine) >= paquetsAnnee) Then
+			If ((nbHeures * cigParHeure) >= contenu) Then
 				PB_eco_1.ImageIndex = 3
 				L_eco_1.ForeColor = Color.Green
 				' The ec_n flag makes each alert appear only once across runs. The icon and colour
@@ -64,91 +64,91 @@ Partial Public Class Main
 			End If
 			' Milestones are checked from lowest to highest. When several are crossed at once,
 			' their dialogs open one after another in that order.
-			If ((nbSemaines * nbCigSemaine) >= 50) Then
+			If ((nbHeures * cigParHeure) >= 50) Then
 				PB_eco_2.ImageIndex = 3
 				L_eco_2.ForeColor = Color.Green
 				If ficIni.ReadInteger("objectifs", "ec_2", 0) = 0 Then
-					F_alerte.message = Math.Round(50 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " d'économisés (50 cigarettes non fumées) !"
+					F_alerte.message = Math.Round(50 / contenu * CDbl(prix), 2).ToString + devise + " d'économisés (50 cigarettes non fumées) !"
 					F_alerte.ShowDialog(Me)
 					ficIni.Write("objectifs", "ec_2", 1)
 					ficIni.Write("objectifs", "nb_ec", ficIni.ReadInteger("objectifs", "nb_ec", 0) + 1)
 				End If
 			End If
-			If ((nbSemaines * nbCigSemaine) >= 100) Then
+			If ((nbHeures * cigParHeure) >= 100) Then
 				PB_eco_3.ImageIndex = 3
 				L_eco_3.ForeColor = Color.Green
 				If ficIni.ReadInteger("objectifs", "ec_3", 0) = 0 Then
-					F_alerte.message = Math.Round(100 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " d'économisés (100 cigarettes non fumées) !"
+					F_alerte.message = Math.Round(100 / contenu * CDbl(prix), 2).ToString + devise + " d'économisés (100 cigarettes non fumées) !"
 					F_alerte.ShowDialog(Me)
 					ficIni.Write("objectifs", "ec_3", 1)
 					ficIni.Write("objectifs", "nb_ec", ficIni.ReadInteger("objectifs", "nb_ec", 0) + 1)
 				End If
 			End If
-			If ((nbSemaines * nbCigSemaine) >= 500) Then
+			If ((nbHeures * cigParHeure) >= 500) Then
 				PB_eco_4.ImageIndex = 3
 				L_eco_4.ForeColor = Color.Green
 				If ficIni.ReadInteger("objectifs", "ec_4", 0) = 0 Then
-					F_alerte.message = Math.Round(500 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " d'économisés (500 cigarettes non fumées) !"
+					F_alerte.message = Math.Round(500 / contenu * CDbl(prix), 2).ToString + devise + " d'économisés (500 cigarettes non fumées) !"
 					F_alerte.ShowDialog(Me)
 					ficIni.Write("objectifs", "ec_4", 1)
 					ficIni.Write("objectifs", "nb_ec", ficIni.ReadInteger("objectifs", "nb_ec", 0) + 1)
 				End If
 			End If
-			If ((nbSemaines * nbCigSemaine) >= 1000) Then
+			If ((nbHeures * cigParHeure) >= 1000) Then
 				PB_eco_5.ImageIndex = 3
 				L_eco_5.ForeColor = Color.Green
 				If ficIni.ReadInteger("objectifs", "ec_5", 0) = 0 Then
-					F_alerte.message = Math.Round(1000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " d'économisés (1000 cigarettes non fumées) !"
+					F_alerte.message = Math.Round(1000 / contenu * CDbl(prix), 2).ToString + devise + " d'économisés (1000 cigarettes non fumées) !"
 					F_alerte.ShowDialog(Me)
 					ficIni.Write("objectifs", "ec_5", 1)
 					ficIni.Write("objectifs", "nb_ec", ficIni.ReadInteger("objectifs", "nb_ec", 0) + 1)
 				End If
 			End If
-			If ((nbSemaines * nbCigSemaine) >= 2000) Then
+			If ((nbHeures * cigParHeure) >= 2000) Then
 				PB_eco_6.ImageIndex = 3
 				L_eco_6.ForeColor = Color.Green
 				If ficIni.ReadInteger("objectifs", "ec_6", 0) = 0 Then
-					F_alerte.message = Math.Round(2000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " d'économisés (2000 cigarettes non fumées) !"
+					F_alerte.message = Math.Round(2000 / contenu * CDbl(prix), 2).ToString + devise + " d'économisés (2000 cigarettes non fumées) !"
 					F_alerte.ShowDialog(Me)
 					ficIni.Write("objectifs", "ec_6", 1)
 					ficIni.Write("objectifs", "nb_ec", ficIni.ReadInteger("objectifs", "nb_ec", 0) + 1)
 				End If
 			End If
-			If ((nbSemaines * nbCigSemaine) >= 3000) Then
+			If ((nbHeures * cigParHeure) >= 3000) Then
 				PB_eco_7.ImageIndex = 3
 				L_eco_7.ForeColor = Color.Green
 				If ficIni.ReadInteger("objectifs", "ec_7", 0) = 0 Then
-					F_alerte.message = Math.Round(3000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " d'économisés (3000 cigarettes non fumées) !"
+					F_alerte.message = Math.Round(3000 / contenu * CDbl(prix), 2).ToString + devise + " d'économisés (3000 cigarettes non fumées) !"
 					F_alerte.ShowDialog(Me)
 					ficIni.Write("objectifs", "ec_7", 1)
 					ficIni.Write("objectifs", "nb_ec", ficIni.ReadInteger("objectifs", "nb_ec", 0) + 1)
 				End If
 			End If
-			If ((nbSemaines * nbCigSemaine) >= 4000) Then
+			If ((nbHeures * cigParHeure) >= 4000) Then
 				PB_eco_8.ImageIndex = 3
 				L_eco_8.ForeColor = Color.Green
 				If ficIni.ReadInteger("objectifs", "ec_8", 0) = 0 Then
-					F_alerte.message = Math.Round(4000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " d'économisés (4000 cigarettes non fumées) !"
+					F_alerte.message = Math.Round(4000 / contenu * CDbl(prix), 2).ToString + devise + " d'économisés (4000 cigarettes non fumées) !"
 					F_alerte.ShowDialog(Me)
 					ficIni.Write("objectifs", "ec_8", 1)
 					ficIni.Write("objectifs", "nb_ec", ficIni.ReadInteger("objectifs", "nb_ec", 0) + 1)
 				End If
 			End If
-			If ((nbSemaines * nbCigSemaine) >= 5000) Then
+			If ((nbHeures * cigParHeure) >= 5000) Then
 				PB_eco_9.ImageIndex = 3
 				L_eco_9.ForeColor = Color.Green
 				If ficIni.ReadInteger("objectifs", "ec_9", 0) = 0 Then
-					F_alerte.message = Math.Round(5000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " d'économisés (5000 cigarettes non fumées) !"
+					F_alerte.message = Math.Round(5000 / contenu * CDbl(prix), 2).ToString + devise + " d'économisés (5000 cigarettes non fumées) !"
 					F_alerte.ShowDialog(Me)
 					ficIni.Write("objectifs", "ec_9", 1)
 					ficIni.Write("objectifs", "nb_ec", ficIni.ReadInteger("objectifs", "nb_ec", 0) + 1)
 				End If
 			End If
-			If ((nbSemaines * nbCigSemaine) >= 10000) Then
+			If ((nbHeures * cigParHeure) >= 10000) Then
 				PB_eco_10.ImageIndex = 3
 				L_eco_10.ForeColor = Color.Green
 				If ficIni.ReadInteger("objectifs", "ec_10", 0) = 0 Then
-					F_alerte.message = Math.Round(10000 / paquetsAnnee * CDbl(prix), 2).ToString + devise + " d'économisés (10000 cigarettes non fumées) !"
+					F_alerte.message = Math.Round(10000 / contenu * CDbl(prix), 2).ToString + devise + " d'économisés (10000 cigarettes non fumées) !"
 					F_alerte.ShowDialog(Me)
 					ficIni.Write("objectifs", "ec_10", 1)
 					ficIni.Write("objectifs", "nb_ec", ficIni.ReadInteger("objectifs", "nb_ec", 0) + 1)
@@ -162,16 +162,16 @@ Partial Public Class Main
 	''' seventeen duration milestones in the same once-only way as the savings.
 	''' </summary>
 	Public Function testObjDureeVie()
-		Dim nbCigParJours, minutesEpargnees As Decimal
+		Dim nbCigNonFumees, minutesEpargnees As Decimal
 		Dim dureeEpargnee
-		Dim nbCigParCigarette As Integer = 11
-		Dim date_depart As Date = Convert.ToDateTime(ficIni.ReadString("config", "dateArret", Date.Now))
+		Dim minutesParCig As Integer = 11
+		Dim dateArret As Date = Convert.ToDateTime(ficIni.ReadString("config", "dateArret", Date.Now))
 		Dim cigParJour As Integer = ficIni.ReadInteger("config", "cigParJour", 0)
 		' The elapsed time here is counted in days rather than hours, so the time regained changes
 		' only in daily steps.
-		Dim nbJours As Decimal = DateDiff(DateInterval.Day, date_depart, Date.Now)
-		nbCigParJours = nbJours * cigParJour
-		minutesEpargnees = nbCigParJours * nbCigParCigarette
+		Dim nbJours As Decimal = DateDiff(DateInterval.Day, dateArret, Date.Now)
+		nbCigNonFumees = nbJours * cigParJour
+		minutesEpargnees = nbCigNonFumees * minutesParCig
 		' Minutes converted to days. Example: 20 a day for 7 days is 140 × 11 = 1540 minutes,
 		' which is about 1.07 days and passes the first milestone.
 		dureeEpargnee = minutesEpargnees / 60 / 24
