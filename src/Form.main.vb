@@ -98,7 +98,7 @@ Partial Public Class Main
         testObjDureeVie()
         ' A missing dateArret falls back to now, so all counters start near zero.
         dateArret = Convert.ToDateTime(ficIni.ReadString("config", "dateArret", Date.Now))
-        Dim economie, dureeVie, nbHeures, nbJours As Decimal
+        Dim economie, nbHeures, nbJours As Decimal
         ' The price is stored as text and converted implicitly, so it must parse in the current
         ' culture. contenu below must not be zero, since it divides the price.
         Dim prix As Decimal = ficIni.ReadString("config", "prix", 0)
@@ -109,11 +109,10 @@ Partial Public Class Main
         economie = nbHeures * cigParHeure / contenu * prix
         Dim minutesParCig As Integer = 11
         nbJours = DateDiff(DateInterval.Day, dateArret, Date.Now)
-        dureeVie = nbJours * cigParJour * minutesParCig
 
         If dateArret < Date.Now Then
             L_decision.Text = "J'ai arrêté de fumer le"
-            L_dateArret.Text = dateArret.ToShortDateString.ToString & " à " & dateArret.Hour.ToString & "H" & dateArret.Minute.ToString
+            L_dateArret.Text = dateArret.ToShortDateString & " à " & dateArret.Hour.ToString & "H" & dateArret.Minute.ToString
             L_compteur.Text = "c'est à dire il y a " & DateDiff(DateInterval.Hour, dateArret, Date.Now).ToString & " heures et " & (DateDiff(DateInterval.Minute, dateArret, Date.Now) Mod 60).ToString & " minutes (" & DateDiff(DateInterval.Day, dateArret, Date.Now).ToString & " jours)."
             ' Savings use whole days, so they grow once a day. For example, 3 days, 20 per day,
             ' contenu 20 and prix 5 give 3*20/20*5 = 15.00. Life regained is 3*20*11 = 660
@@ -122,7 +121,7 @@ Partial Public Class Main
             NotifyIconEx1.Text = "J'ai arrêté de fumer depuis " & DateDiff(DateInterval.Hour, dateArret, Date.Now).ToString & " heures et " & (DateDiff(DateInterval.Minute, dateArret, Date.Now) Mod 60).ToString & " minutes (" & DateDiff(DateInterval.Day, dateArret, Date.Now).ToString & " jours)."
         Else
             L_decision.Text = "J'ai décidé d'arrêter de fumer le"
-            L_dateArret.Text = dateArret.ToShortDateString.ToString & " à " & dateArret.Hour.ToString & "H" & dateArret.Minute.ToString
+            L_dateArret.Text = dateArret.ToShortDateString & " à " & dateArret.Hour.ToString & "H" & dateArret.Minute.ToString
             ' DateDiff is negative before the quit date. Negating before Mod keeps the minutes
             ' positive.
             L_compteur.Text = "c'est à dire dans " & (-DateDiff(DateInterval.Hour, dateArret, Date.Now)).ToString & " heures et " & ((-DateDiff(DateInterval.Minute, dateArret, Date.Now)) Mod 60).ToString & " minutes (" & (-DateDiff(DateInterval.Day, dateArret, Date.Now)).ToString & " jours)."

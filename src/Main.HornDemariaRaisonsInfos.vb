@@ -280,7 +280,6 @@ Partial Public Class Main
     ''' </summary>
     Private Sub B_raisonHaut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_raisonHaut.Click
         Dim temp As Object
-        temp = LB_raisons.Items(LB_raisons.SelectedIndex)
         temp = LB_raisons.Items(LB_raisons.SelectedIndex - 1)
         LB_raisons.Items(LB_raisons.SelectedIndex - 1) = LB_raisons.Items(LB_raisons.SelectedIndex)
         LB_raisons.Items(LB_raisons.SelectedIndex) = temp
@@ -294,7 +293,6 @@ Partial Public Class Main
     ''' </summary>
     Private Sub B_raisonBas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_raisonBas.Click
         Dim temp As Object
-        temp = LB_raisons.Items(LB_raisons.SelectedIndex)
         temp = LB_raisons.Items(LB_raisons.SelectedIndex + 1)
         LB_raisons.Items(LB_raisons.SelectedIndex + 1) = LB_raisons.Items(LB_raisons.SelectedIndex)
         LB_raisons.Items(LB_raisons.SelectedIndex) = temp
